@@ -1,0 +1,2 @@
+Partial Class Details
+End Class
