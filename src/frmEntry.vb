@@ -1,0 +1,2 @@
+Public Class frmEntry
+End Class

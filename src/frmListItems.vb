@@ -1,0 +1,2 @@
+Public Class frmListItems
+End Class

@@ -1,0 +1,2 @@
+Public Class frmReports
+End Class

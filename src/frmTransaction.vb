@@ -1,0 +1,2 @@
+Public Class frmTransaction
+End Class
