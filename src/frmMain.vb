@@ -14,7 +14,8 @@ Public Class frmMain
             ' Turning the timer off and on again restarts its 1000 ms interval.
             Timer1.Enabled = False
             Timer1.Enabled = True
-            Return True
+            SecondsCount = 0
+            Return False
         End If
         Return False
     End Function
@@ -59,8 +60,9 @@ Public Class frmMain
         ' + 1.
         If SecondsCount > TimeOutSeconds Then
             ' The timer is stopped first so that ticks cannot raise the message again while the
-            ' modal box is open.
+            ' modal box is open, and input on the box no longer counts as activity.
             Timer1.Enabled = False
+            Application.RemoveMessageFilter(Me)
             ' The "/" operator divides as floating point, so 900 seconds shows as 15 and 90
             ' seconds shows as 1.5.
             MessageBox.Show("Program has been inactive for " & TimeOutSeconds / 60 & " minutes…. Exiting Now…. Cheers!")
