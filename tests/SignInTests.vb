@@ -15,7 +15,7 @@ Public Class SignInTests
         Global.CONSDONLINE.My.MyProject.Forms.frmMain = Nothing
         Using closer As New MessageBoxCloser
             Assert.Equal(DialogResult.OK, SignIn("admin", "admin123").DialogResult)
-            Assert.Equal(0, closer.Count)
+            Assert.Empty(closer.Texts)
         End Using
         Assert.Equal("admin", entryUserName)
         Assert.Equal("Site Administrator", entryUserFullName)
@@ -41,7 +41,7 @@ Public Class SignInTests
         Using closer As New MessageBoxCloser
             Assert.NotEqual(DialogResult.OK, SignIn("admin", "wrong").DialogResult)
             Assert.NotEqual(DialogResult.OK, SignIn("admin", "").DialogResult)
-            Assert.Equal(2, closer.Count)
+            Assert.Equal({"Wrong user name or password.", "Enter the user name and the password."}, closer.Texts)
         End Using
         Assert.Null(entryUserFullName)
     End Sub

@@ -36,16 +36,16 @@ Public Class SiteFixture
     End Sub
 End Class
 
-' Closes each message box that the code under test shows, as a user's OK would, and counts them.
+' Closes each message box that the code under test shows, as a user's OK would, and keeps its text.
 Public Class MessageBoxCloser
     Implements IDisposable
 
-    Public Count As Integer
+    Public ReadOnly Texts As New List(Of String)
     Private WithEvents Timer1 As New Timer With {.Interval = 50, .Enabled = True}
 
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
         For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList
-            Count += 1
+            Texts.Add(box.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
             box.Close()
         Next
     End Sub
