@@ -42,6 +42,7 @@ Partial Class frmReports
         Me.ComboBox1.Items.AddRange(New Object() {"SD Monthly", "SD Yearly", "Summery Unit Wise", "Summery Year Wise"})
         Me.ComboBox1.Location = New System.Drawing.Point(60, 12)
         Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.SelectedIndex = 0
         Me.ComboBox1.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox1.TabIndex = 0
         '

@@ -61,7 +61,7 @@ Namespace CrystalDecisions.Windows.Forms
         Inherits UserControl
 
         Private ReadOnly ReportLabel As New Label With {.Dock = DockStyle.Top}
-        Private ReadOnly RowsGrid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True}
+        Private ReadOnly RowsGrid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False}
         Private Source As Object
 
         Public Sub New()
