@@ -40,7 +40,12 @@ Public Class frmMain
     End Sub
 
     Private Sub ChangePasswordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangePasswordToolStripMenuItem.Click
-
+        Dim OldPassword As String = InputBox("Old password", "Change Password")
+        Dim NewPassword As String = InputBox("New password", "Change Password")
+        If NewPassword = "" Then Exit Sub
+        Dim Reply As String = ""
+        SendDatatoSitebyPOSTMethod("CoreQuery", "&insData=ChangePassword&UserName=" & Uri.EscapeDataString(entryUserName) & _
+            "&Password=" & Uri.EscapeDataString(OldPassword) & "&NewPassword=" & Uri.EscapeDataString(NewPassword), Reply)
     End Sub
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -139,6 +144,7 @@ Public Class frmMain
         Dim newfrmListItems As New frmListItems
         newfrmListItems.MdiParent = Me
         newfrmListItems.Text = "List of All Deduction CC Wise"
+        newfrmListItems.DataGridView1.DataSource = FunctionDetailReport("Report", "AllDeductionList")
         newfrmListItems.Show()
         Me.Cursor = Cursors.Default
     End Sub
@@ -148,6 +154,7 @@ Public Class frmMain
         Dim newfrmListItems As New frmListItems
         newfrmListItems.MdiParent = Me
         newfrmListItems.Text = "List of All Deduction Dy. Wise CC Wise"
+        newfrmListItems.DataGridView1.DataSource = FunctionDetailReport("Report", "DyWiseDeductionList")
         newfrmListItems.Show()
         Me.Cursor = Cursors.Default
     End Sub

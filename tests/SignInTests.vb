@@ -1,7 +1,7 @@
 Public Class SignInTests
     Implements IClassFixture(Of SiteFixture)
 
-    Private Shared Function SignIn(ByVal UserName As String, ByVal Password As String) As frmLogin
+    Friend Shared Function SignIn(ByVal UserName As String, ByVal Password As String) As frmLogin
         Dim login As New frmLogin
         login.TextBox1.Text = UserName
         login.TextBox2.Text = Password

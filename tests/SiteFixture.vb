@@ -5,7 +5,8 @@ Imports System.Net.Sockets
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-' Starts the stand-in site on a free loopback port with a new database and points SiteURL at it.
+' Starts the stand-in site on a free loopback port with a new database and points SiteURL at it;
+' the idle timeout is set as src/App.config sets it.
 Public Class SiteFixture
     Implements IDisposable
 
@@ -27,6 +28,7 @@ Public Class SiteFixture
         SiteProcess = Process.Start(info)
         SiteProcess.StandardOutput.ReadLine()
         SiteURL = "http://127.0.0.1:" & port & "/"
+        TimeOutSeconds = 900
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -36,17 +38,25 @@ Public Class SiteFixture
     End Sub
 End Class
 
-' Closes each message box that the code under test shows, as a user's OK would, and keeps its text.
+' Closes each message box that the code under test shows, as a user's OK would, and keeps its text;
+' answers each input box with the next of Answers.
 Public Class MessageBoxCloser
     Implements IDisposable
 
     Public ReadOnly Texts As New List(Of String)
+    Public ReadOnly Answers As New Queue(Of String)
     Private WithEvents Timer1 As New Timer With {.Interval = 50, .Enabled = True}
 
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
         For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList
-            Texts.Add(box.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
-            box.Close()
+            Dim input As TextBox = box.Controls.OfType(Of TextBox).SingleOrDefault
+            If input Is Nothing Then
+                Texts.Add(box.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+                box.Close()
+            Else
+                input.Text = Answers.Dequeue
+                box.DialogResult = DialogResult.OK
+            End If
         Next
     End Sub
 

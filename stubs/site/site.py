@@ -65,7 +65,7 @@ def core_query(db, f):
         return f"Saved: Sr No {srno} revised amount is now {row[0] - amount}"
     if action == "MoveReleased":
         cur = db.execute("UPDATE SDDetail SET Released = 1 WHERE REVISEDAMT = 0 AND Released = 0")
-        return f"{cur.rowcount} released records shifted"
+        return f"Records shifted as released: {cur.rowcount}"
     if action == "ChangePassword":
         cur = db.execute("UPDATE Users SET Password = ? WHERE UserName = ? AND Password = ?",
                          (f["NewPassword"], f["UserName"], f["Password"]))
