@@ -73,4 +73,16 @@ Public Class IdleTimeoutTests
             Next
         End Using
     End Sub
+
+    <Fact>
+    Public Sub IdleProgramSaysSoAndExits()
+        Global.CONSDONLINE.My.MyProject.Forms.frmMain = Nothing
+        TimeOutSeconds = 1
+        Using main As New frmMain, closer As New MessageBoxCloser
+            Application.AddMessageFilter(main)
+            Application.Run(main)
+            Assert.Equal({"Program has been inactive for " & 1 / 60 & " minutes…. Exiting Now…. Cheers!"}, closer.Texts)
+        End Using
+        TimeOutSeconds = 900
+    End Sub
 End Class
