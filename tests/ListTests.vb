@@ -9,7 +9,6 @@ Public Class ListTests
     End Function
 
     Private Shared Sub Save(ByVal UserName As String, ByVal PostData As String)
-        entryUserName = UserName
         SendDatatoSitebyPOSTMethod("CoreQuery", PostData & "&UserName=" & UserName, "")
     End Sub
 
