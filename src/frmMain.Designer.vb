@@ -42,9 +42,9 @@ Partial Class frmMain
         Me.ChangePasswordToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip
         Me.ToolStripStatusMachineName = New System.Windows.Forms.ToolStripStatusLabel
-        Me.ToolStripStatusUserName = New System.Windows.Forms.ToolStripStatusLabel
+        Me.ToolStripStatusSoftwareVersion = New System.Windows.Forms.ToolStripStatusLabel
+        Me.ToolStripStatusActiveUser = New System.Windows.Forms.ToolStripStatusLabel
         Me.ToolStripStatusLoginTime = New System.Windows.Forms.ToolStripStatusLabel
-        Me.ToolStripStatusInactiveTime = New System.Windows.Forms.ToolStripStatusLabel
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.MenuStrip1.SuspendLayout()
         Me.StatusStrip1.SuspendLayout()
@@ -167,7 +167,7 @@ Partial Class frmMain
         '
         'StatusStrip1
         '
-        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusMachineName, Me.ToolStripStatusUserName, Me.ToolStripStatusLoginTime, Me.ToolStripStatusInactiveTime})
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusMachineName, Me.ToolStripStatusSoftwareVersion, Me.ToolStripStatusActiveUser, Me.ToolStripStatusLoginTime})
         Me.StatusStrip1.Location = New System.Drawing.Point(0, 339)
         Me.StatusStrip1.Name = "StatusStrip1"
         Me.StatusStrip1.Size = New System.Drawing.Size(814, 22)
@@ -181,12 +181,19 @@ Partial Class frmMain
         Me.ToolStripStatusMachineName.Spring = True
         Me.ToolStripStatusMachineName.Text = "ToolStripStatusMachineName"
         '
-        'ToolStripStatusUserName
+        'ToolStripStatusSoftwareVersion
         '
-        Me.ToolStripStatusUserName.Name = "ToolStripStatusUserName"
-        Me.ToolStripStatusUserName.Size = New System.Drawing.Size(199, 17)
-        Me.ToolStripStatusUserName.Spring = True
-        Me.ToolStripStatusUserName.Text = "ToolStripStatusUserName"
+        Me.ToolStripStatusSoftwareVersion.Name = "ToolStripStatusSoftwareVersion"
+        Me.ToolStripStatusSoftwareVersion.Size = New System.Drawing.Size(199, 17)
+        Me.ToolStripStatusSoftwareVersion.Spring = True
+        Me.ToolStripStatusSoftwareVersion.Text = "ToolStripStatusSoftwareVersion"
+        '
+        'ToolStripStatusActiveUser
+        '
+        Me.ToolStripStatusActiveUser.Name = "ToolStripStatusActiveUser"
+        Me.ToolStripStatusActiveUser.Size = New System.Drawing.Size(199, 17)
+        Me.ToolStripStatusActiveUser.Spring = True
+        Me.ToolStripStatusActiveUser.Text = "ToolStripStatusActiveUser"
         '
         'ToolStripStatusLoginTime
         '
@@ -194,13 +201,6 @@ Partial Class frmMain
         Me.ToolStripStatusLoginTime.Size = New System.Drawing.Size(199, 17)
         Me.ToolStripStatusLoginTime.Spring = True
         Me.ToolStripStatusLoginTime.Text = "ToolStripStatusLoginTime"
-        '
-        'ToolStripStatusInactiveTime
-        '
-        Me.ToolStripStatusInactiveTime.Name = "ToolStripStatusInactiveTime"
-        Me.ToolStripStatusInactiveTime.Size = New System.Drawing.Size(199, 17)
-        Me.ToolStripStatusInactiveTime.Spring = True
-        Me.ToolStripStatusInactiveTime.Text = "ToolStripStatusInactiveTime"
         '
         'Timer1
         '
@@ -239,9 +239,9 @@ Partial Class frmMain
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents ToolStripStatusMachineName As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents ToolStripStatusUserName As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusSoftwareVersion As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusActiveUser As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ToolStripStatusLoginTime As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents ToolStripStatusInactiveTime As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReleasedItemsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UpdatedItemsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
